@@ -87,7 +87,7 @@ Public Class Form3
             .Add("Pm", 145.0)
             .Add("Sm", 150.36)
             .Add("Eu", 151.96)
-            .Add("Gd", 147.25)
+            .Add("Gd", 157.25)
             .Add("Tb", 158.925)
             .Add("Dy", 162.5)
             .Add("Ho", 164.93)
