@@ -212,7 +212,12 @@ Public Class Form3
     End Function
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        TextBox38.Text = CalculateWeight(TextBox37.Text).ToString
+        Try
+            TextBox38.Text = CalculateWeight(TextBox37.Text).ToString
+        Catch ex As KeyNotFoundException
+            ' A symbol missing from atomicwt is bad input, so it is shown in place of a weight.
+            TextBox38.Text = "Unknown"
+        End Try
     End Sub
 
     ''' <summary>

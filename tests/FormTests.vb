@@ -6,6 +6,9 @@ Public Class FormTests
         Form3.TextBox37.Text = "Fe3O4"
         Form3.Button7.PerformClick()
         Assert.Equal("231.5386", Form3.TextBox38.Text)
+        Form3.TextBox37.Text = "fe3o4"
+        Form3.Button7.PerformClick()
+        Assert.Equal("Unknown", Form3.TextBox38.Text)
     End Sub
 
     <Fact>
